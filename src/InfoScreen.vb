@@ -33,7 +33,7 @@ Public Class InfoScreen
             .SmoothingMode = SmoothingMode.HighQuality
             .PixelOffsetMode = PixelOffsetMode.HighQuality
 
-            Dim img = My.Resources.Logo_ZALDATO
+            Dim img = My.Resources.Logo_IMO
 
             Dim targetHeight = Me.pnlLogo.Height
 
