@@ -47,6 +47,8 @@ Public Class InfoScreen
 
             e.Graphics.DrawImage(img, rect)
 
+            img.Dispose()
+
         End With
 
     End Sub
